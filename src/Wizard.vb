@@ -61,7 +61,7 @@ Public Class Wizard
             End If
 
             lstFolders.Clear()
-            For Each dir In My.Computer.FileSystem.GetDirectories(fbd.SelectedPath)
+            For Each dir As String In My.Computer.FileSystem.GetDirectories(fbd.SelectedPath)
                 lstFolders.Add(dir)
             Next
 
