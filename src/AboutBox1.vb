@@ -39,6 +39,7 @@ Public NotInheritable Class AboutBox1
                     My.Computer.FileSystem.DeleteFile(versionPath)
                 End If
 
+                My.Computer.FileSystem.CreateDirectory(Wizard.AppDataPath & "\RALVIRIO Software Manager\Temp")
                 My.Computer.Network.DownloadFile("http://d01belveza.example/Downloads/BootAnimationCreator/version.txt", versionPath)
                 newVersion = My.Computer.FileSystem.ReadAllText(versionPath)
                 ' This is a plain string comparison, so any difference, even a trailing newline in

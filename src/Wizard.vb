@@ -224,7 +224,8 @@ Public Class Wizard
                 My.Computer.FileSystem.DeleteFile(updateFileDir)
             End If
 
-            'Download the version.txt file
+            'Download the version.txt file (Mono's DownloadFile doesn't create its folder)
+            My.Computer.FileSystem.CreateDirectory(AppDataPath & "\RALVIRIO Software Manager\Temp")
             My.Computer.Network.DownloadFile("http://updates.example/Downloads/BootAnimationCreator/version.txt", updateFileDir)
             Dim updateAppVersion = My.Computer.FileSystem.ReadAllText(updateFileDir)
             If currentAppVersion <> updateAppVersion Then
