@@ -12,7 +12,7 @@ Public NotInheritable Class AboutBox1
         Dim d01sm As String = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFilesX86) & "\RALVIRIO BelveZa\RALVIRIO Software Manager\RALVIRIO Software Manager.exe"
         If My.Computer.FileSystem.FileExists(d01sm) Then
             ' End stops the whole program at once, without running form closing events.
-            Process.Start(d01sm, Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\RALVIRIO Software Manager\XML\Boot Animation Creator.xml")
+            Process.Start(d01sm, """" & Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\RALVIRIO Software Manager\XML\Boot Animation Creator.xml""")
             End
         Else
             If MessageBox.Show("RALVIRIO Software Manager is not installed. You must install it, in order to update Boot Animation Creator. Do you want to get it now?", "Boot Animation Creator", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = DialogResult.Yes Then

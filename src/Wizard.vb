@@ -232,7 +232,7 @@ Public Class Wizard
                 If MessageBox.Show("An update is available! Click OK to open RALVIRIO Software Manager and update your program!", "Boot Animation Creator", MessageBoxButtons.OKCancel, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.OK Then
                     Dim d01Path As String = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFilesX86) & "\RALVIRIO MicroApps\RALVIRIO Software Manager\RALVIRIO Software Manager.exe"
                     If My.Computer.FileSystem.FileExists(d01Path) Then
-                        Process.Start(d01Path, Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\RALVIRIO Software Manager\XML\Boot Animation Creator.xml")
+                        Process.Start(d01Path, """" & Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\RALVIRIO Software Manager\XML\Boot Animation Creator.xml""")
                         End
                     Else
                         If MessageBox.Show("RALVIRIO Software Manager is not installed. You must install it, in order to update Boot Animation Creator. Do you want to get it now?", "Boot Animation Creator", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then

@@ -3,6 +3,29 @@ Imports Boot_Animation_Creator
 ''' <summary>The steps that the jobs' tests share, each done through the program's own controls.</summary>
 Module Jobs
     Public ReadOnly AppData As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
+    Public Const Previewer As String = "/RALVIRIO MicroApps/Boot Animation Previewer"
+
+    ''' <summary>Runs act with Boot Animation Previewer (the stand-in that stubs/install.sh put there) moved away.</summary>
+    Public Sub WithoutPreviewer(act As Action)
+        Directory.Move(Previewer, Previewer & ".away")
+        Try
+            act()
+        Finally
+            Directory.Move(Previewer & ".away", Previewer)
+        End Try
+    End Sub
+
+    ''' <summary>Waits for a file that another thread or process writes, and reads it.</summary>
+    Public Function WaitFor(file As String) As String
+        For i = 1 To 100
+            Threading.Thread.Sleep(300)
+            Try
+                If IO.File.Exists(file) Then Return IO.File.ReadAllText(file)
+            Catch ex As IOException
+            End Try
+        Next
+        Return IO.File.ReadAllText(file)
+    End Function
 
     ''' <summary>A boot animation folder: part0 and part1, each with two 8 x 6 frames.</summary>
     Public Function MakeFolder(Optional format As Imaging.ImageFormat = Nothing) As String
@@ -18,9 +41,8 @@ Module Jobs
         Return dir
     End Function
 
-    ''' <summary>The Wizard as My.Forms makes it, shown; with the update server answering the program's own version.</summary>
+    ''' <summary>The Wizard as My.Forms makes it, shown.</summary>
     Public Function Open() As Wizard
-        Server.Start(Server.CurrentVersion())
         Boot_Animation_Creator.My.Forms.Wizard = Nothing
         Dim w = Boot_Animation_Creator.My.Forms.Wizard
         w.Show()

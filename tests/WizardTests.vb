@@ -3,16 +3,17 @@ Imports Boot_Animation_Creator
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class WizardTests
+    Public Sub New()
+        Server.Start(Server.CurrentVersion())
+        Boot_Animation_Creator.My.Settings.AutoUpdateChecked = False
+    End Sub
+
     <Fact>
     Public Sub WizardOpensAndWritesTheSoftwareManagerXml()
         Dim xml = Path.Combine(AppData, "RALVIRIO Software Manager", "XML", "Boot Animation Creator.xml")
         If File.Exists(xml) Then File.Delete(xml)
         Dim w = Open()
-        For i = 1 To 50
-            If File.Exists(xml) Then Exit For
-            Threading.Thread.Sleep(100)
-        Next
-        Assert.Contains("<appName>Boot Animation Creator</appName>", File.ReadAllText(xml))
+        Assert.Contains("<appName>Boot Animation Creator</appName>", WaitFor(xml))
         w.Close()
     End Sub
 
@@ -21,7 +22,7 @@ Public Class WizardTests
         Dim w = Open()
         w.btnNext.PerformClick()
         Assert.Equal(1, w.TabControl1.SelectedIndex)
-        Assert.False(w.btnNext.Enabled, "step3 next")
+        Assert.False(w.btnNext.Enabled)
         w.btnBack.PerformClick()
         Assert.Equal(0, w.TabControl1.SelectedIndex)
         Assert.False(w.btnBack.Enabled)
@@ -111,18 +112,48 @@ Public Class WizardTests
         Dim w = ToStep2(dir)
         w.btnNext.PerformClick()
         Assert.Equal("8 6 30" & vbCrLf & "p 0 5 part1" & vbCrLf, File.ReadAllText(Path.Combine(dir, "desc.txt")).Replace(vbLf, vbCrLf).Replace(vbCr & vbCrLf, vbCrLf))
-        Assert.False(w.btnNext.Enabled, "step3 next")
+        Assert.False(w.btnNext.Enabled)
         w.btnBack.PerformClick()
 
         Dim zip = Path.Combine(dir, "out.zip")
         Save(w, zip)
-        Assert.False(File.Exists(Path.Combine(dir, "Thumbs.db")), "db")
+        Assert.False(File.Exists(Path.Combine(dir, "Thumbs.db")))
         Using saved = Ionic.Zip.ZipFile.Read(zip)
             Assert.Equal({"desc.txt", "part1/0.png", "part1/1.png"}, saved.Entries.Where(Function(e) Not e.IsDirectory).Select(Function(e) e.FileName).OrderBy(Function(n) n))
             Assert.All(saved.Entries, Sub(e) Assert.Equal(Ionic.Zip.CompressionMethod.None, e.CompressionMethod))
         End Using
         Assert.Equal("Your boot animation is saved!", w.Label16.Text)
         Assert.True(w.btnNext.Enabled)
+        w.Close()
+    End Sub
+
+    <Fact>
+    Public Sub FinishPageFinishesAndTheMenuOpensFromThePicture()
+        Dim dir = MakeFolder()
+        Dim w = ToStep2(dir)
+        Save(w, Path.Combine(dir, "out.zip"))
+        w.btnNext.PerformClick()
+        Assert.True(w.btnFinish.Visible)
+        Assert.False(w.btnNext.Visible)
+        w.btnFinish.PerformClick()
+        Assert.True(w.IsDisposed)
+
+        w = Open()
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(w.picBannerTop, {EventArgs.Empty})
+        Assert.True(w.cmsMenu.Visible)
+        Assert.Equal({"Options", "Help", "Exit"}, w.cmsMenu.Items.OfType(Of ToolStripMenuItem).Select(Function(i) i.Text))
+        w.ExitToolStripMenuItem.PerformClick()
+        Assert.True(w.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub ChangelogOpensFromTheHelpMenu()
+        Dim w = Open()
+        w.ViewChangelogToolStripMenuItem.PerformClick()
+        Dim shown = Boot_Animation_Creator.My.Forms.Changelog
+        Assert.True(shown.Visible)
+        Assert.True(shown.txtChangelog.ReadOnly)
+        Assert.StartsWith("Version ", shown.txtChangelog.Text)
         w.Close()
     End Sub
 End Class

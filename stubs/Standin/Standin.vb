@@ -8,13 +8,15 @@ Imports System.IO
 Module Standin
     Sub Main(args As String())
         Dim exe = Reflection.Assembly.GetEntryAssembly().Location
+        ' Started by a path with backslashes, as the program starts it, Mono puts the working folder before it.
+        If exe.Contains("\") Then exe = exe.Substring(exe.IndexOf("\"c)).Replace("\", "/")
         Dim given = String.Join(" ", args)
         Dim lines As New List(Of String) From {Path.GetFileName(exe) & " " & given}
+        Dim temp = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "Boot Animation Previewer", "Temp")
         If Path.GetFileName(exe) = "RALVIRIO Software Manager.exe" Then
-            Dim info = XDocument.Load(given).Root
+            Dim info = XDocument.Load(File.OpenRead(given)).Root
             lines.Add(info.Element("appName").Value & " " & info.Element("version").Value)
-        Else
-            Dim temp = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "Boot Animation Previewer", "Temp")
+        ElseIf Directory.Exists(temp) Then
             lines.Add(File.ReadAllText(Path.Combine(temp, "desc.txt")).TrimEnd())
             For Each part In Directory.GetDirectories(temp).OrderBy(Function(d) d)
                 lines.Add(Path.GetFileName(part) & ": " & String.Join(" ", Directory.GetFiles(part).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(f) f)))
