@@ -75,11 +75,13 @@ Module Jobs
         Return w
     End Function
 
-    ''' <summary>On to Step 3, and the boot animation saved to zip.</summary>
-    Public Sub Save(w As Wizard, zip As String)
+    ''' <summary>On to Step 3, and the boot animation saved to out.zip in its folder, whose path it gives.</summary>
+    Public Function Save(w As Wizard) As String
+        Dim zip = Path.Combine(w.bootAnimationDir, "out.zip")
         w.btnNext.PerformClick()
         Dim saved = Ui.AnswerDialog(zip)
         w.btnSave.PerformClick()
         saved.Wait()
-    End Sub
+        Return zip
+    End Function
 End Module

@@ -50,17 +50,17 @@ Module Ui
                                      End Function)
     End Function
 
-    ''' <summary>Picks a path in the next folder or file dialog (Nothing: Cancel).</summary>
+    ''' <summary>Picks a path in the next folder or file dialog.</summary>
     Public Function AnswerDialog(path As String) As Tasks.Task
         Return Answer(Function(f) f.GetType().Name = "DialogForm",
                       Sub(f)
                           Dim dialog = Field(Of CommonDialog)(f, "owner", f.GetType())
-                          If TypeOf dialog Is FileDialog AndAlso path IsNot Nothing Then
+                          If TypeOf dialog Is FileDialog Then
                               Field(Of ComboBox)(dialog, "fileNameComboBox", GetType(FileDialog)).Text = path
                               Field(Of Button)(dialog, "openSaveButton", GetType(FileDialog)).PerformClick()
                           Else
-                              If path IsNot Nothing Then CType(dialog, FolderBrowserDialog).SelectedPath = path
-                              f.DialogResult = If(path Is Nothing, DialogResult.Cancel, DialogResult.OK)
+                              CType(dialog, FolderBrowserDialog).SelectedPath = path
+                              f.DialogResult = DialogResult.OK
                           End If
                       End Sub)
     End Function

@@ -95,9 +95,8 @@ Public Class UpdateTests
 
     <Fact>
     Public Sub PreviewExtractsTheZipAndStartsThePreviewer()
-        Dim dir = MakeFolder()
-        Dim w = ToStep2(dir)
-        Save(w, Path.Combine(dir, "out.zip"))
+        Dim w = ToStep2(MakeFolder())
+        Save(w)
         WithoutPreviewer(Sub() w.btnNext.PerformClick())
         Assert.False(w.btnPreview.Enabled)
         w.TabControl1.SelectTab(3)

@@ -115,8 +115,7 @@ Public Class WizardTests
         Assert.False(w.btnNext.Enabled)
         w.btnBack.PerformClick()
 
-        Dim zip = Path.Combine(dir, "out.zip")
-        Save(w, zip)
+        Dim zip = Save(w)
         Assert.False(File.Exists(Path.Combine(dir, "Thumbs.db")))
         Using saved = Ionic.Zip.ZipFile.Read(zip)
             Assert.Equal({"desc.txt", "part1/0.png", "part1/1.png"}, saved.Entries.Where(Function(e) Not e.IsDirectory).Select(Function(e) e.FileName).OrderBy(Function(n) n))
@@ -129,9 +128,8 @@ Public Class WizardTests
 
     <Fact>
     Public Sub FinishPageFinishesAndTheMenuOpensFromThePicture()
-        Dim dir = MakeFolder()
-        Dim w = ToStep2(dir)
-        Save(w, Path.Combine(dir, "out.zip"))
+        Dim w = ToStep2(MakeFolder())
+        Save(w)
         w.btnNext.PerformClick()
         Assert.True(w.btnFinish.Visible)
         Assert.False(w.btnNext.Visible)
