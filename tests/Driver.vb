@@ -1,5 +1,3 @@
-Imports Boot_Animation_Creator
-
 ''' <summary>
 ''' The jobs that end the whole program (End) run in a process of their own, as the program itself runs:
 ''' BootAnimationCreator.Tests.exe offer|about.

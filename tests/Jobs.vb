@@ -1,5 +1,3 @@
-Imports Boot_Animation_Creator
-
 ''' <summary>The steps that the jobs' tests share, each done through the program's own controls.</summary>
 Module Jobs
     Public ReadOnly AppData As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)

@@ -1,7 +1,3 @@
-Imports System.Net
-Imports System.Net.Sockets
-Imports System.Threading
-
 ''' <summary>
 ''' Runs the update server stand-in (stubs/UpdateServer) over a folder of its own, and points the
 ''' program at it through http_proxy, as the README's start command does.

@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports System.Threading
-
 ''' <summary>
 ''' Answers the windows that the program opens (message boxes and Mono's managed file and folder
 ''' dialogs, which block the thread that opened them), as a user would: on that window's own thread.

@@ -1,5 +1,3 @@
-Imports Boot_Animation_Creator
-
 Public Class UpdateTests
     Private ReadOnly versionFile As String = Path.Combine(AppData, "RALVIRIO Software Manager", "Temp", "version.txt")
     Private ReadOnly xml As String = Path.Combine(AppData, "RALVIRIO Software Manager", "XML", "Boot Animation Creator.xml")

@@ -1,5 +1,3 @@
-Imports Boot_Animation_Creator
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class WizardTests

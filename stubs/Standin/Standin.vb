@@ -3,7 +3,6 @@
 ' them. It records what it was started with, on the console and in started.log beside itself: as the
 ' previewer, the boot animation in AppData's Boot Animation Previewer\Temp; as the Software Manager, the
 ' appName and version of the XML file that it is given.
-Imports System.IO
 
 Module Standin
     Sub Main(args As String())

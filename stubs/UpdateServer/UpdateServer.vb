@@ -2,10 +2,6 @@
 ' can't reach: it serves the files of a folder by the request's path over HTTP on 127.0.0.1, whatever the
 ' host name. The program reaches it through http_proxy=http://127.0.0.1:PORT.
 ' Start: mono UpdateServer.exe FOLDER PORT
-Imports System.IO
-Imports System.Net
-Imports System.Net.Sockets
-Imports System.Text
 
 Public Module UpdateServer
     Sub Main(args As String())
