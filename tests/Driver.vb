@@ -16,8 +16,7 @@ Module Driver
 
     ''' <summary>Runs the job, waits for the program to end, and gives what the Software Manager stand-in in dir recorded.</summary>
     Public Function Run(job As String, dir As String) As String
-        Dim log = Path.Combine(dir, "started.log")
-        If File.Exists(log) Then File.Delete(log)
+        Dim log = NewLog(dir)
         Using child = Process.Start(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BootAnimationCreator.Tests.exe"), job)
             Assert.True(child.WaitForExit(60000))
         End Using

@@ -13,6 +13,13 @@ Module Jobs
         End Try
     End Sub
 
+    ''' <summary>The started.log that the stand-in in dir writes, cleared before it is started.</summary>
+    Public Function NewLog(dir As String) As String
+        Dim log = Path.Combine(dir, "started.log")
+        If IO.File.Exists(log) Then IO.File.Delete(log)
+        Return log
+    End Function
+
     ''' <summary>Waits for a file that another thread or process writes, and reads it.</summary>
     Public Function WaitFor(file As String) As String
         For i = 1 To 100

@@ -82,8 +82,7 @@ Public Class UpdateTests
                 w.Close()
             End Sub)
 
-        Dim log = Path.Combine(Previewer, "started.log")
-        If File.Exists(log) Then File.Delete(log)
+        Dim log = NewLog(Previewer)
         Dim launched = Open()
         Assert.Equal("Launch Boot Animation Previewer", launched.GetBootAnimationPreviewerToolStripMenuItem.Text)
         launched.GetBootAnimationPreviewerToolStripMenuItem.PerformClick()
@@ -101,8 +100,7 @@ Public Class UpdateTests
         w.TabControl1.SelectTab(4)
         Assert.True(w.btnPreview.Enabled)
 
-        Dim log = Path.Combine(Previewer, "started.log")
-        If File.Exists(log) Then File.Delete(log)
+        Dim log = NewLog(Previewer)
         w.btnPreview.PerformClick()
         Assert.Equal({"epreviewer.exe externalbootanimationpreviewer", "8 6 30", "p 0 5 part1", "part1: 0.png 1.png"}, WaitFor(log).Replace(vbCr, "").Split({vbLf}, StringSplitOptions.RemoveEmptyEntries))
         w.Close()
