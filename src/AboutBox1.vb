@@ -41,9 +41,8 @@ Public NotInheritable Class AboutBox1
 
                 My.Computer.FileSystem.CreateDirectory(Wizard.AppDataPath & "\RALVIRIO Software Manager\Temp")
                 My.Computer.Network.DownloadFile("http://d01belveza.example/Downloads/BootAnimationCreator/version.txt", versionPath)
-                newVersion = My.Computer.FileSystem.ReadAllText(versionPath)
-                ' This is a plain string comparison, so any difference, even a trailing newline in
-                ' the file, enables Update.
+                newVersion = My.Computer.FileSystem.ReadAllText(versionPath).Trim
+                ' This is a plain string comparison, so any other version enables Update.
                 If curVersion = newVersion Then
                     Button1.Enabled = False
                 Else

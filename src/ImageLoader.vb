@@ -6,9 +6,8 @@ Public NotInheritable Class ImageLoader
         ' Reading all bytes first releases the file handle, so the file stays editable.
         Dim imageBytes As Byte() = IO.File.ReadAllBytes(path)
         Dim image As Image
-        Using ms As New IO.MemoryStream(imageBytes)
-            image = Image.FromStream(ms)
-        End Using
+        ' GDI+ reads the stream for as long as the image lives, so the stream is left open.
+        image = Image.FromStream(New IO.MemoryStream(imageBytes))
         Return image
     End Function
 End Class

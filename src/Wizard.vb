@@ -67,7 +67,7 @@ Public Class Wizard
 
             'Validate the folders!
             Dim img As Image
-            img = Image.FromFile(My.Computer.FileSystem.GetFiles(lstFolders(0))(0))
+            img = ImageLoader.FromFileNoLock(My.Computer.FileSystem.GetFiles(lstFolders(0))(0))
 
             If img.PixelFormat = Imaging.PixelFormat.Indexed Or img.PixelFormat = Imaging.PixelFormat.Format1bppIndexed Or _
                 img.PixelFormat = Imaging.PixelFormat.Format4bppIndexed Or img.PixelFormat = Imaging.PixelFormat.Format8bppIndexed Then
@@ -227,7 +227,7 @@ Public Class Wizard
             'Download the version.txt file (Mono's DownloadFile doesn't create its folder)
             My.Computer.FileSystem.CreateDirectory(AppDataPath & "\RALVIRIO Software Manager\Temp")
             My.Computer.Network.DownloadFile("http://updates.example/Downloads/BootAnimationCreator/version.txt", updateFileDir)
-            Dim updateAppVersion = My.Computer.FileSystem.ReadAllText(updateFileDir)
+            Dim updateAppVersion = My.Computer.FileSystem.ReadAllText(updateFileDir).Trim
             If currentAppVersion <> updateAppVersion Then
                 If MessageBox.Show("An update is available! Click OK to open RALVIRIO Software Manager and update your program!", "Boot Animation Creator", MessageBoxButtons.OKCancel, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.OK Then
                     Dim d01Path As String = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFilesX86) & "\RALVIRIO MicroApps\RALVIRIO Software Manager\RALVIRIO Software Manager.exe"
