@@ -5,9 +5,7 @@ Public NotInheritable Class ImageLoader
     Public Shared Function FromFileNoLock(ByVal path As String) As Image
         ' Reading all bytes first releases the file handle, so the file stays editable.
         Dim imageBytes As Byte() = IO.File.ReadAllBytes(path)
-        Dim image As Image
         ' GDI+ reads the stream for as long as the image lives, so the stream is left open.
-        image = Image.FromStream(New IO.MemoryStream(imageBytes))
-        Return image
+        Return Image.FromStream(New IO.MemoryStream(imageBytes))
     End Function
 End Class

@@ -363,9 +363,7 @@ Public Class Wizard
 
     Private Sub btnAddLoop_Click(sender As System.Object, e As System.EventArgs) Handles btnAddLoop.Click
         Dim frmAddLoop As New AddLoopForm
-        Dim result As New DialogResult
-        result = frmAddLoop.ShowDialog(Me)
-        If result = DialogResult.OK Then
+        If frmAddLoop.ShowDialog(Me) = DialogResult.OK Then
             lstLoopCollection.Add(frmAddLoop.loopItem)
             lstProperties.Items.Add(frmAddLoop.loopItem.folderName & ", " & frmAddLoop.loopItem.loopNumber & ", " & frmAddLoop.loopItem.loopDelay)
             If lstLoopCollection.Count > 0 Then
@@ -380,9 +378,7 @@ Public Class Wizard
         ElseIf lstProperties.SelectedIndex = 0 Then
             btnRemoveLoop.Enabled = False
             Dim frmBaseProperties As New BasePropertiesEditor
-            Dim result As New DialogResult
-            result = frmBaseProperties.ShowDialog(Me)
-            If result = DialogResult.OK Then
+            If frmBaseProperties.ShowDialog(Me) = DialogResult.OK Then
                 Dim baseSize As New Size
                 baseSize.Width = frmBaseProperties.propWidth
                 baseSize.Height = frmBaseProperties.propHeight
@@ -393,9 +389,7 @@ Public Class Wizard
         ElseIf lstProperties.SelectedIndex > 0 Then
             Dim formAddLoop As New AddLoopForm
             formAddLoop.propMode = 1
-            Dim formResult As DialogResult
-            formResult = formAddLoop.ShowDialog(Me)
-            If formResult = DialogResult.OK Then
+            If formAddLoop.ShowDialog(Me) = DialogResult.OK Then
                 lstLoopCollection(lstProperties.SelectedIndex - 1) = formAddLoop.loopItem
                 lstProperties.Items(lstProperties.SelectedIndex) = formAddLoop.loopItem.folderName & ", " & formAddLoop.loopItem.loopNumber & ", " & formAddLoop.loopItem.loopDelay
             End If
