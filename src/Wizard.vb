@@ -82,7 +82,6 @@ Public Class Wizard
             End If
 
             btnNext.Enabled = True
-            btnNext.Enabled = True
             lstProperties.Items.Clear()
             'Calculate image size and speed.
             Dim fi2 As New FileInfo(My.Computer.FileSystem.GetFiles(My.Computer.FileSystem.GetDirectories(bootAnimationDir)(0))(0))
