@@ -217,16 +217,16 @@ Public Class Wizard
 
     Public Sub CheckForUpdates()
         Try
-            Dim updateFileDir = AppDataPath & "\RALVIRIO Software Manager\Temp\version.txt"
+            Dim updateFilePath = AppDataPath & "\RALVIRIO Software Manager\Temp\version.txt"
             Dim currentAppVersion = My.Application.Info.Version.ToString
-            If My.Computer.FileSystem.FileExists(updateFileDir) Then
-                My.Computer.FileSystem.DeleteFile(updateFileDir)
+            If My.Computer.FileSystem.FileExists(updateFilePath) Then
+                My.Computer.FileSystem.DeleteFile(updateFilePath)
             End If
 
             'Download the version.txt file (Mono's DownloadFile doesn't create its folder)
             My.Computer.FileSystem.CreateDirectory(AppDataPath & "\RALVIRIO Software Manager\Temp")
-            My.Computer.Network.DownloadFile("http://updates.example/Downloads/BootAnimationCreator/version.txt", updateFileDir)
-            Dim updateAppVersion = My.Computer.FileSystem.ReadAllText(updateFileDir).Trim
+            My.Computer.Network.DownloadFile("http://updates.example/Downloads/BootAnimationCreator/version.txt", updateFilePath)
+            Dim updateAppVersion = My.Computer.FileSystem.ReadAllText(updateFilePath).Trim
             If currentAppVersion <> updateAppVersion Then
                 If MessageBox.Show("An update is available! Click OK to open RALVIRIO Software Manager and update your program!", "Boot Animation Creator", MessageBoxButtons.OKCancel, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.OK Then
                     Dim d01Path As String = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFilesX86) & "\RALVIRIO MicroApps\RALVIRIO Software Manager\RALVIRIO Software Manager.exe"
